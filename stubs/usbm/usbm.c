@@ -26,12 +26,18 @@ static int board_value(const char *key, char *out, size_t size)
     return 1;
 }
 
+/* A number in decimal or 0x hex. */
+static long number_of(const char *text)
+{
+    return strncmp(text, "0x", 2) == 0 || strncmp(text, "0X", 2) == 0
+        ? strtol(text + 2, NULL, 16) : strtol(text, NULL, 10);
+}
+
 static long board_number(const char *key)
 {
     char text[256];
     board_value(key, text, sizeof text);
-    return strncmp(text, "0x", 2) == 0 || strncmp(text, "0X", 2) == 0
-        ? strtol(text + 2, NULL, 16) : strtol(text, NULL, 10);
+    return number_of(text);
 }
 
 short USBm_FindDevices(void)
@@ -67,8 +73,9 @@ short USBm_InitPorts(unsigned char device)
 
 short USBm_ReadA(unsigned char device, unsigned char *data)
 {
-    if (!USBm_FindDevices() || device != 0)
+    char text[256];
+    if (device != 0 || !board_value("porta", text, sizeof text))
         return 0;
-    *data = (unsigned char)board_number("porta");
+    *data = (unsigned char)number_of(text);
     return 1;
 }
