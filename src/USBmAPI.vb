@@ -28,7 +28,7 @@ Module USBmAPI
 
  Public Declare Function USBm_DeviceProd Lib "USBm.dll" Alias "USBm_DeviceProd" (ByVal device As Byte, ByVal product As String) As Short
 
- Public Declare Function USBm_DeviceSer Lib "USBm.dll" Alias "USBm_DeviceSer" (ByVal device As Byte, ByVal product As String) As Short
+ Public Declare Function USBm_DeviceSer Lib "USBm.dll" Alias "USBm_DeviceSer" (ByVal device As Byte, ByVal serial As String) As Short
 
  Public Declare Function USBm_RecentError Lib "USBm.dll" Alias "USBm_RecentError" (ByVal errorstring As String) As Short
 
